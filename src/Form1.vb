@@ -134,6 +134,7 @@ Public Class Form1
 
         If result = DialogResult.OK Then
             Form2.scriptbox.Text = IO.File.ReadAllText(dialog.FileName)
+            Form2.Visible = True
             Me.file.Text = dialog.FileName
             status.Text = status.Text + vbNewLine + "SQL File Loaded!"
         End If
@@ -342,6 +343,7 @@ Public Class Form1
 
         If result = DialogResult.OK Then
             Form2.scriptbox.Text = IO.File.ReadAllText(dialog.FileName)
+            Form2.Visible = True
             Me.file.Text = dialog.FileName
             status.Text = status.Text + vbNewLine + "SQL File Loaded!"
         End If
