@@ -2,7 +2,6 @@ Namespace My
 
     'The user's settings: the saved notes, the notes' auto save and auto load ("1" or "0") and
     'the database that the Npc SQL Creator preselects.
-    <Global.System.Configuration.SettingsProviderAttribute(GetType(Global.System.Configuration.LocalFileSettingsProvider))> _
     Partial Friend NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase
 
