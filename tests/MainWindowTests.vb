@@ -48,9 +48,7 @@ Public Class MainWindowTests
     Sub OpenLogChoosesALogInTheFolderAndHandsItToTheSystem()
         Using New KeptFolder(logFolder)
             Directory.CreateDirectory(logFolder)
-            Dim log As String = Path.Combine(logFolder, "Log.log"), marker As String = TempFile(".ran")
-            File.WriteAllText(log, "#!/bin/sh" & vbLf & "touch '" & marker & "'" & vbLf)
-            Process.Start("chmod", "+x """ & log & """").WaitForExit()
+            WriteRecordingScript(Path.Combine(logFolder, "Log.log"))
             Dim folderShown As String = Nothing, filterShown As String = Nothing
             Ui.Run(Sub()
                        OnWindow("Open Log - L2J Studio v1", Sub(dialog)
@@ -62,8 +60,7 @@ Public Class MainWindowTests
                    End Sub)
             Assert.Equal("L2JStudio", folderShown)
             Assert.Equal("Log Files (*.log)", filterShown)
-            Assert.True(WaitFor(Function() File.Exists(marker)))
-            File.Delete(marker)
+            Assert.True(WaitFor(Function() File.Exists(Path.Combine(logFolder, "Log.log.ran"))))
         End Using
     End Sub
 
@@ -156,8 +153,7 @@ Public Class MainWindowTests
     Sub CommandLineStartsCmdFoundOnThePath()
         Dim folder As String = TempFile("")
         Directory.CreateDirectory(folder)
-        File.WriteAllText(Path.Combine(folder, "cmd.exe"), "#!/bin/sh" & vbLf & "touch ""$0.ran""" & vbLf)
-        Process.Start("chmod", "+x """ & Path.Combine(folder, "cmd.exe") & """").WaitForExit()
+        WriteRecordingScript(Path.Combine(folder, "cmd.exe"))
         Dim searched As String = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", folder & Path.PathSeparator & searched)
         Try

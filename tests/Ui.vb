@@ -74,6 +74,12 @@ Module Ui
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) Controls(Of T)(c).Concat(If(TypeOf c Is T, {CType(c, T)}, {})))
     End Function
 
+    ' Writes an executable script that, when run, makes the file named as itself plus ".ran".
+    Sub WriteRecordingScript(ByVal script As String)
+        File.WriteAllText(script, "#!/bin/sh" & vbLf & "touch ""$0.ran""" & vbLf)
+        Process.Start("chmod", "+x """ & script & """").WaitForExit()
+    End Sub
+
     Function TempFile(ByVal extension As String) As String
         Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & extension)
     End Function
