@@ -51,16 +51,11 @@ Module Ui
         timer.Start()
     End Sub
 
-    ' In the file dialog titled title, types the folder of a full path and presses Enter to go
-    ' there, then types the file's name and presses Enter.
+    ' In the file dialog titled title, types name (a full path, or a file in the dialog's folder)
+    ' into the file name box and presses Enter.
     Sub ChooseFile(ByVal title As String, ByVal name As String)
         OnWindow(title, Sub(dialog)
-                            Dim nameBox As ComboBox = Controls(Of ComboBox)(dialog).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                            If Path.IsPathRooted(name) Then
-                                nameBox.Text = Path.GetDirectoryName(name)
-                                dialog.AcceptButton.PerformClick()
-                            End If
-                            nameBox.Text = Path.GetFileName(name)
+                            Controls(Of ComboBox)(dialog).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = name
                             dialog.AcceptButton.PerformClick()
                         End Sub)
     End Sub
