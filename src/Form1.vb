@@ -60,7 +60,7 @@ Public Class Form1
             sw.WriteLine(My.Application.Info.StackTrace)
             sw.WriteLine("#######################################")
             sw.WriteLine("Log:")
-            sw.WriteLine(My.Application.Log)
+            sw.WriteLine(status.Text)
             sw.Close()
 
         Else
@@ -76,7 +76,7 @@ Public Class Form1
             sw.WriteLine(My.Application.Info.StackTrace)
             sw.WriteLine("#######################################")
             sw.WriteLine("Log:")
-            sw.WriteLine(My.Application.Log)
+            sw.WriteLine(status.Text)
             sw.Close()
 
         End If
@@ -183,7 +183,7 @@ Public Class Form1
         Dim result As DialogResult = dialog.ShowDialog()
 
         If result = DialogResult.OK Then
-            Dim sw As StreamWriter = IO.File.AppendText(dialog.FileName)
+            Dim sw As StreamWriter = IO.File.CreateText(dialog.FileName)
             sw.WriteLine(Editor.Text())
             sw.Close()
             status.Text = status.Text + vbNewLine + "Saved as : " & dialog.FileName

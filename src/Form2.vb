@@ -50,9 +50,9 @@ End Sub
         savecustomize.Title = "SQL Creator - Save SQL File"
         savecustomize.Filter = "SQL Files (*.sql)|*.sql"
         If savecustomize.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' AppendText adds to an existing file instead of replacing it, so saving twice to one
-            ' file keeps both scripts. A missing file is created.
-            Dim sw As IO.StreamWriter = IO.File.AppendText(savecustomize.FileName)
+            ' CreateText replaces an existing file, as the dialog's overwrite question says. A
+            ' missing file is created.
+            Dim sw As IO.StreamWriter = IO.File.CreateText(savecustomize.FileName)
             sw.WriteLine(scriptbox.Text)
             sw.Close()
         End If

@@ -40,7 +40,7 @@ Public Class MainWindowTests
             Dim log As String = File.ReadAllText(Path.Combine(logFolder, "Log.log"))
             Assert.Equal(2, log.Split({"Created at: "}, StringSplitOptions.None).Length - 1)
             Assert.Contains("Arguments:", log)
-            Assert.Contains("Log:", log)
+            Assert.Contains("Log:" & Environment.NewLine & "L2J Studio Started" & vbNewLine & "Saving Log...", log)
         End Using
     End Sub
 
@@ -136,12 +136,14 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Sub SaveAsAppendsTheNotesToTheChosenFile()
+    Sub SaveAsReplacesTheChosenFileWithTheNotes()
         Dim chosen As String = TempFile(".txt")
+        File.WriteAllText(chosen, "old notes")
         Ui.Run(Sub()
                    My.Forms.Form1.Show()
                    My.Forms.Form1.Editor.Text = "my notes"
                    ChooseFile("Save as - L2JStudio", chosen)
+                   ConfirmOverwrite()
                    My.Forms.Form1.Button2.PerformClick()
                    Assert.EndsWith("Saved as : " & chosen, My.Forms.Form1.status.Text)
                End Sub)

@@ -111,9 +111,9 @@ Public Class SqlCreatorTests
     End Sub
 
     <Fact>
-    Sub SaveAsAppendsTheScriptAndAboutShowsItsBox()
+    Sub SaveAsReplacesTheFileWithTheScriptAndAboutShowsItsBox()
         Dim chosen As String = TempFile(".sql"), about As Boolean
-        File.WriteAllText(chosen, "-- kept" & Environment.NewLine)
+        File.WriteAllText(chosen, "-- old")
         Ui.Run(Sub()
                    Dim creator As Form2 = Form2WithNpc()
                    creator.scriptbox.Text = "INSERT 1;"
@@ -126,7 +126,7 @@ Public Class SqlCreatorTests
                                                             End Sub)
                    creator.Button3.PerformClick()
                End Sub)
-        Assert.Equal("-- kept" & Environment.NewLine & "INSERT 1;" & Environment.NewLine, File.ReadAllText(chosen))
+        Assert.Equal("INSERT 1;" & Environment.NewLine, File.ReadAllText(chosen))
         Assert.True(about)
         File.Delete(chosen)
     End Sub
