@@ -178,7 +178,7 @@ Public Class Form1
         Dim dialog As SaveFileDialog = New SaveFileDialog()
 
         dialog.Title = "Save as - L2JStudio"
-        dialog.FilterIndex = "4"
+        dialog.FilterIndex = 4
         dialog.Filter = "SQL File (*.sql)|*.sql|Multisell File (*.xml)|*.xml|HTML File (*.html)|*.html|Notes (*.txt)|*.txt"
         Dim result As DialogResult = dialog.ShowDialog()
 
@@ -268,8 +268,7 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.FormClosing
-        Dim processesByName As Process() = Process.GetProcessesByName("L2J Studio")
-        For Each p As Process In processesByName
+        For Each p As Process In Process.GetProcessesByName("L2J Studio")
             Try
                 p.Kill()
             Catch ex As Exception
